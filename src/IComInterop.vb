@@ -38,7 +38,7 @@ Public Interface IComInterop
     Function NewWebShoppingCartSync4(User As IUser, Template As IShoppingCartTemplate) As IWebShoppingCartSync
     Function NewInventory() As IInventory
     Function NewPO() As IPO
-    Function NewBackgroundInventoryPost(User As IUser) As IBackgroundInventoryPost
+    Function NewBackgroundInventoryPost(User As IUser) As IBackgroundProcess
     Function NewImpExpColumns(Session As ISession) As IImpExpColumns
     Function NewImportInventoryBalanceAdjustments(Import As IImportDocument, WriteToDb As Boolean, DefaultTransactionDate As Date) As IImport
     Function NewImportInventoryReceipts(Import As IImportDocument, WriteToDb As Boolean, DefaultTransactionDate As Date) As IImport

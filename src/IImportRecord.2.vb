@@ -1,7 +1,7 @@
 ''' <summary>
 ''' A record/row in an import process
 ''' </summary>
-Public Interface IImportRecord
+Partial Public Interface IImportRecord
     Inherits System.Collections.IEnumerable
 
 

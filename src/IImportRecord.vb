@@ -8,7 +8,7 @@ Imports System.Runtime.InteropServices
 <Guid("43107385-C5E9-4DBD-96D3-2D4DF22CC78C")> _
 <InterfaceType(ComInterfaceType.InterfaceIsIUnknown)> _
 <CLSCompliant(False)> _
-Public Interface IImportRecord
+Partial Public Interface IImportRecord
 
   ''' <summary>
   ''' Opens the table represented by this object

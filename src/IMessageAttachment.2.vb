@@ -6,7 +6,7 @@ Imports System.Runtime.InteropServices
 <ComVisible(True)>
 <System.Runtime.InteropServices.Guid("1E770884-6A5E-4DAE-B3DE-E6E841085C6F")>
 <InterfaceType(ComInterfaceType.InterfaceIsIUnknown)>
-Public Interface IMessageAttachment
+Partial Public Interface IMessageAttachment
 
     ''' <summary>
     ''' Required. File name of attachment if this is an attachment to be sent with a message.

@@ -2,9 +2,7 @@
 ''' False makes references a compiler warning rather than an error.
 ''' </summary>
 <Obsolete("SyneDor is deprecated", False)>
-Public Interface IMessageAttachment
-
-  Property FilePath() As String
+Partial Public Interface IMessageAttachment
 
   Property Title() As String
 

@@ -1,11 +1,10 @@
 Imports System.Runtime.InteropServices
 
 ''' <summary>
-''' Single-method callback contract, IUnknown-only, so callers bind it early.
+''' The rest of ISignalControl. Its Guid and InterfaceType are those of ISignalControl.vb, and
+''' this part is compiled last, so Signal takes the slot after Suspend.
 ''' </summary>
 <ComVisible(True)>
-<Guid("70A96521-F76A-4EA3-BDB3-E66DD15874DD")>
-<InterfaceType(ComInterfaceType.InterfaceIsIUnknown)>
-Public Interface ISignalControl
+Partial Public Interface ISignalControl
     Sub Signal()
 End Interface

@@ -8,7 +8,7 @@ Imports System.Runtime.InteropServices
 ''' </summary>
 <Guid("CDA642EE-1BD7-48D9-8CFA-6241A89B1D5C")> _
 <InterfaceType(ComInterfaceType.InterfaceIsIUnknown)> _
-Public Interface ISignalControl
+Partial Public Interface ISignalControl
 	''' <summary>
   ''' The number of suspend signals issued by various aspects of the application
 	''' </summary>
