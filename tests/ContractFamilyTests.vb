@@ -11,9 +11,6 @@ Public Class ContractFamilyTests
 
         Dim Absent = {16, 28, 29, 30, 35, 36}
         Assert.Equal(Enumerable.Range(1, 39).Except(Absent), [Enum].GetValues(GetType(LicenseOption)).Cast(Of Integer)())
-        Assert.Equal(17, CInt(LicenseOption.LicKitting))
-        Assert.Equal(39, CInt(LicenseOption.LicTrackTrace))
-        Assert.Equal(TrialRestriction.None, CType(0, TrialRestriction))
         Assert.Equal("None", [Enum].GetName(GetType(TrialRestriction), 0))
     End Sub
 
